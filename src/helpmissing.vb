@@ -1,0 +1,3 @@
+Public Class helpmissing
+
+End Class
