@@ -579,3 +579,27 @@ Public Class calcdataDataSet
         End Property
     End Class
 End Class
+
+Namespace calcdataDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads the table calc of the calcdata database into a calcDataTable.
+    '''</summary>
+    Partial Public Class calcTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean
+        
+        Public Overridable Function Fill(ByVal dataTable As calcdataDataSet.calcDataTable) As Integer
+            Dim adapter As New Global.System.Data.OleDb.OleDbDataAdapter
+            adapter.SelectCommand = New Global.System.Data.OleDb.OleDbCommand
+            adapter.SelectCommand.CommandText = "SELECT `key`, `Period`, `NetGrowth`, `Total` FROM `calc`"
+            adapter.SelectCommand.Connection = New Global.System.Data.OleDb.OleDbConnection
+            adapter.SelectCommand.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""C:\Program Files\CompoundCalculator\calcdata.mdb"""
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace

@@ -619,3 +619,15 @@ Public Class dataDataSet
         End Property
     End Class
 End Class
+
+Namespace dataDataSetTableAdapters
+    
+    '''<summary>
+    '''Table adapter of the table user; the program only sets ClearBeforeFill.
+    '''</summary>
+    Partial Public Class userTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean
+    End Class
+End Namespace
