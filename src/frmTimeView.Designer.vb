@@ -101,13 +101,14 @@ Partial Class frmTimeView
         '
         'vTimeView
         '
+        Me.vTimeView.AllowUserToAddRows = False
         Me.vTimeView.AllowUserToOrderColumns = True
         DataGridViewCellStyle5.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.vTimeView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle5
         Me.vTimeView.AutoGenerateColumns = False
         Me.vTimeView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.vTimeView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.KeyDataGridViewTextBoxColumn, Me.PeriodDataGridViewTextBoxColumn, Me.NetGrowthDataGridViewTextBoxColumn, Me.TotalDataGridViewTextBoxColumn})
-        Me.vTimeView.DataSource = Me.CalcBindingSource2
+        Me.vTimeView.DataSource = Me.CalcBindingSource
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         DataGridViewCellStyle9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
