@@ -377,7 +377,7 @@ Public Class FrmCalc
     ''' Widths follow the form width. Vertical positions are offsets from the stored designer
     ''' positions.
     ''' </summary>
-    Private Sub resize_Calc()
+    Private Sub resize_Calc() Handles Me.Resize
         If Not Initialized Then Exit Sub
         txtAnswer.Width = Me.Width - 60
         txtAmount.Width = Me.Width - 60
@@ -391,12 +391,12 @@ Public Class FrmCalc
         ' Fonts are rescaled only while Height / 22 lies between 4 and 22, that is, a height from
         ' 89 to 483.
         If Not ((Me.Height / 22 < 22) And (Me.Height / 22 > 4)) Then GoTo skipfont
-        txtAnswer.Font = New Font("Times New Romain", CSng(Me.Height / 18))
-        lblanswer.Font = New Font("Times New Romain", CSng(Me.Height / 30))
-        txtAmount.Font = New Font("Times New Romain", CSng(Me.Height / 22))
-        txtInterest.Font = New Font("Times New Romain", CSng(Me.Height / 22))
-        txtPeriod.Font = New Font("Times New Romain", CSng(Me.Height / 22))
-        txtCompounding.Font = New Font("Times New Romain", CSng(Me.Height / 22))
+        txtAnswer.Font = New Font("Times New Roman", CSng(Me.Height / 18))
+        lblanswer.Font = New Font("Times New Roman", CSng(Me.Height / 30))
+        txtAmount.Font = New Font("Times New Roman", CSng(Me.Height / 22))
+        txtInterest.Font = New Font("Times New Roman", CSng(Me.Height / 22))
+        txtPeriod.Font = New Font("Times New Roman", CSng(Me.Height / 22))
+        txtCompounding.Font = New Font("Times New Roman", CSng(Me.Height / 22))
         
 skipfont:
         Ansloc = New Point(txtAnswer.Location.X, InitPos.answer.Y - Me.Height / factor)
