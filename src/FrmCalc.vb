@@ -549,7 +549,7 @@ skipfont:
         If (CompoundingOn) Then
             txtCompounding.Enabled = True
             If rbFutureValue.Checked Then ' Future Value
-                If BeginningAnuity Then
+                If Not BeginningAnuity Then
                     ' With zero interest the expression is 0/0 in Double and CDec throws. The
                     ' empty catch then leaves answer at 0.
                     Try
@@ -627,14 +627,14 @@ skipfont:
                     answer = 0
                     ' Row-by-row accumulation. For whole periods, the last row equals the closed
                     ' form CalculateAnuity uses for the same Beginning/End choice. For 100 at 5%,
-                    ' the Beginning branch gives 100, 205, 315.25 and the End branch gives 105,
-                    ' 215.25, 331.01.
+                    ' the Beginning branch gives 105, 215.25, 331.01 and the End branch gives 100,
+                    ' 205, 315.25.
                     For i = 1 To last_period
                         If Not BeginningAnuity Then ' Ordinary Annuity
-                            answer = (((answer + amount) * tinterest) + answer + amount)
+                            answer = ((answer * tinterest) + answer + amount)
                             frmTimeView.addrow(i, amount, answer)
                         Else ' Annuity Due
-                            answer = ((answer * tinterest) + answer + amount)
+                            answer = (((answer + amount) * tinterest) + answer + amount)
                             frmTimeView.addrow(i, amount, answer)
                         End If
                         frmTimeView.Refresh()
