@@ -350,15 +350,14 @@ Public Class FrmCalc
         If Not (CompoundingOn) Then
             If rbFutureValue.Checked Then ' Future Amount
                 temp_answer = amount * (interest / 100)
-                ' CInt rounds rather than truncates. With period 3 this adds rows 1 and 2.
-                For i = 1 To CInt(period) - 1
+                For i = 1 To last_period
                     answer = i * temp_answer
                     frmTimeView.addrow(i, answer, answer + amount)
                     frmTimeView.Refresh()
                 Next
             Else ' Present Amount
                 temp_answer = amount * (interest / 100)
-                For i = 1 To CInt(period) - 1
+                For i = 1 To last_period
                     answer = i * temp_answer
                     frmTimeView.addrow(i, answer, amount - answer)
                     frmTimeView.Refresh()
