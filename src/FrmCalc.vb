@@ -667,10 +667,6 @@ skipfont:
                     frmTimeView.addrow(period, Result.Answer - Result.Amount, Result.Answer)
                 End If
             End If
-
-            If period Mod 1 Then
-                frmTimeView.addrow(period, Result.Answer - Result.Amount, Result.Answer)
-            End If
         End If
         If TimeView Then
             sTimeView(amount, interest, period)
