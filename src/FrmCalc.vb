@@ -183,7 +183,7 @@ Public Class FrmCalc
                 End If
                 Return CDec(txtCompounding.Text)
             Catch ex As Exception
-                MsgBox("The value for Amount was not a proper number")
+                MsgBox("The value for Compounding was not a proper number")
                 txtCompounding.Text = "1"
             End Try
         End If
