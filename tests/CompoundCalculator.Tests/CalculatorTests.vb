@@ -57,9 +57,9 @@ Public Class CalculatorTests
     <Fact>
     Public Sub InputChecksClearWhatIsWrong()
         Run(Sub()
-                Dim form As FrmCalc = Calc("abc", "6", "0", "2")
+                Dim form As FrmCalc = Calc("abc", "6", "abc", "2")
                 form.Button1_Click_1(form.Button1, EventArgs.Empty)
-                Assert.Equal({"The value for Amount was not a proper number"}, Messages)
+                Assert.Equal({"The value for Amount was not a proper number", "The value for Compounding was not a proper number"}, Messages)
                 Assert.Equal("", form.txtAmount.Text)
                 Assert.Equal("1", form.txtCompounding.Text)
                 Assert.Equal(Money(0D), form.txtAnswer.Text)
@@ -67,10 +67,12 @@ Public Class CalculatorTests
                 Messages.Clear()
                 form.txtAmount.Text = "1000"
                 form.txtInterest.Text = "-6"
+                form.txtCompounding.Text = "0.5"
                 form.Button1_Click_1(form.Button1, EventArgs.Empty)
                 Assert.Equal({" Negative Values are not Permitted"}, Messages)
                 Assert.Equal("", form.txtInterest.Text)
                 Assert.Equal("1000", form.txtAmount.Text)
+                Assert.Equal("1", form.txtCompounding.Text)
                 Assert.Equal(Money(0D), form.txtAnswer.Text)
             End Sub)
     End Sub
@@ -82,6 +84,18 @@ Public Class CalculatorTests
                 MyProject.Forms.helpmissing.Hide()
                 form.BtnHelp_Click(form.BtnHelp, EventArgs.Empty)
                 Assert.True(MyProject.Forms.helpmissing.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResizingLaysOutTheBoxesAgain()
+        Run(Sub()
+                Dim form As FrmCalc = Calc()
+                form.Size = New Size(600, 400)
+                Assert.Equal(540, form.txtAnswer.Width)
+                Assert.Equal("600 400", form.lblPosition.Text)
+                Assert.Equal(form.lblAmount.Font.FontFamily, form.txtAmount.Font.FontFamily)
+                Assert.Equal(400 / 22, form.txtAmount.Font.Size, 3)
             End Sub)
     End Sub
 End Class

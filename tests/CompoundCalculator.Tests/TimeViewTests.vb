@@ -52,6 +52,41 @@ Public Class TimeViewTests
             End Sub)
     End Sub
 
+    <Theory>
+    <InlineData("btnBeginning", 331.01)>
+    <InlineData("btnEnd", 315.25)>
+    Public Sub AnnuityFutureValueRowsEndAtTheAnswer(ByVal payment As String, ByVal answer As Decimal)
+        Run(Sub()
+                Dim form As FrmCalc = Calc("100", "5", "1", "3")
+                form.btnSavings.PerformClick()
+                CType(form.Controls.Find(payment, True).Single(), RadioButton).PerformClick()
+                Dim totals As Decimal() = OpenTimeView(form)
+                Assert.Equal(Money(answer), form.txtAnswer.Text)
+                Assert.Equal(answer, totals.Last())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnnuityFractionalPeriodHasOneRow()
+        Run(Sub()
+                Dim form As FrmCalc = Calc("100", "5", "1", "2.5")
+                form.btnSavings.PerformClick()
+                Dim totals As Decimal() = OpenTimeView(form)
+                ' The red row, the row of the inputs, periods 1 and 2, then the row for 2.5.
+                Assert.Equal(5, totals.Length)
+                Assert.Equal(form.txtAnswer.Text, Money(totals.Last()))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SimpleInterestRowsRunToTheLastPeriod()
+        Run(Sub()
+                Dim form As FrmCalc = Calc("1000", "6", "1", "3")
+                form.BtnCompounding.PerformClick()
+                Assert.Equal({0D, 1000D, 1060D, 1120D, 1180D}, OpenTimeView(form))
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub ClickingTheTimeViewClearsItsTable()
         Run(Sub()
