@@ -28,14 +28,14 @@ Partial Class helpmissing
         Me.lblMissing.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblMissing.Name = "lblMissing"
         Me.lblMissing.TabIndex = 0
-        Me.lblMissing.Text = "The help file is missing. It belongs in the folder that the calculator was installed in."
+        Me.lblMissing.Text = "The help file is missing."
         Me.lblMissing.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'helpmissing
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(300, 100)
+        Me.ClientSize = New System.Drawing.Size(300, 80)
         Me.Controls.Add(Me.lblMissing)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
