@@ -1,7 +1,6 @@
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports CompoundCalculator.My
-Imports Microsoft.Win32
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
