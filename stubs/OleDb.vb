@@ -21,10 +21,11 @@ Namespace Global.System.Data.OleDb
             Dim builder As New Common.DbConnectionStringBuilder
             builder.ConnectionString = ConnectionString
             Dim source As String = CStr(builder("Data Source"))
-            Dim file As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, source.Substring(source.LastIndexOfAny({"\"c, "/"c}) + 1))
+            Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
+            Dim file As String = Path.Combine(folder, source.Substring(source.LastIndexOfAny({"\"c, "/"c}) + 1))
             Dim schema As String = Nothing
             If Not IO.File.Exists(file) Then
-                schema = IO.File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "calcdata.sql"))
+                schema = IO.File.ReadAllText(Path.Combine(folder, "calcdata.sql"))
             End If
             Sqlite.ConnectionString = "Data Source=" & file
             Sqlite.Open()
