@@ -75,9 +75,9 @@ Public Class frmTimeView
         ReSizeDatagrid()
     End Sub
     Private Sub ReSizeDatagrid()
-        ' Sized from the form's outer size, which includes its borders and title bar.
-        vTimeView.Width = Me.Width - 10
-        vTimeView.Height = Me.Height - 10
+        ' Sized from the form's client area, inside its borders and title bar.
+        vTimeView.Width = Me.ClientSize.Width - 10
+        vTimeView.Height = Me.ClientSize.Height - 10
 
     End Sub
 

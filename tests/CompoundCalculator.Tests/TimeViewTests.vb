@@ -29,6 +29,8 @@ Public Class TimeViewTests
                 Dim view As frmTimeView = MyProject.Forms.frmTimeView
                 Assert.True(view.Visible)
                 Assert.Equal(New Point(form.Right, form.Top), view.Location)
+                view.Size = New Size(500, 400)
+                Assert.True(view.vTimeView.Bottom < view.ClientSize.Height AndAlso view.vTimeView.Right < view.ClientSize.Width)
                 ' The red row for period 0, the row of the inputs, then 24 monthly steps.
                 Assert.Equal(26, totals.Length)
                 Assert.Equal(1127.16D, totals.Last())
