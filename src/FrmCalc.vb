@@ -550,20 +550,20 @@ skipfont:
             If rbFutureValue.Checked Then ' Future Value
                 If Not BeginningAnuity Then
                     ' With zero interest the expression is 0/0 in Double and CDec throws. The
-                    ' empty catch then leaves answer at 0.
+                    ' catch then gives the sum of the payments.
                     Try
                         ' Example: payments of 100 at 5% for 3 periods give 100 * 0.157625 / 0.05
                         ' = 315.25. The other branch multiplies by 1.05, giving 331.01.
                         answer = CDec(amount * (((1 + tinterest) ^ period - 1) / tinterest))
                     Catch ex As Exception
-                        ' An error has happen 
+                        If tinterest = 0 Then answer = amount * period
                     End Try
 
                 Else
                     Try
                         answer = CDec(amount * (((1 + tinterest) ^ period - 1) / tinterest) * (1 + tinterest))
                     Catch ex As Exception
-                        ' An error has happen 
+                        If tinterest = 0 Then answer = amount * period
                     End Try
 
                 End If
@@ -574,12 +574,14 @@ skipfont:
                         ' 272.32. The branch with the extra (1 + i) factor gives 285.94.
                         answer = CDec(amount * ((1 - (1 / (1 + tinterest)) ^ period) / tinterest))
                     Catch ex As Exception
+                        If tinterest = 0 Then answer = amount * period
 
                     End Try
                 Else
                     Try
                         answer = CDec(amount * ((1 - (1 / (1 + tinterest)) ^ period) / tinterest) * (1 + tinterest))
                     Catch ex As Exception
+                        If tinterest = 0 Then answer = amount * period
                     End Try
 
                 End If
@@ -674,13 +676,14 @@ skipfont:
         End If
     End Sub
     ''' <summary>
-    ''' Returns 0 when the formula throws, for example at zero interest.
+    ''' At zero interest, where the formula throws, returns the sum of the payments.
     ''' </summary>
     Private Function PVAnuity(ByVal Amt As Decimal, ByVal tinterest As Decimal, ByVal period As Decimal) As Decimal
         Dim answer As Decimal
         Try
             answer = CDec(Amt * ((1 - (1 / (1 + tinterest)) ^ period) / tinterest))
         Catch ex As Exception
+            If tinterest = 0 Then answer = Amt * period
         End Try
         Return answer
         
@@ -698,6 +701,7 @@ skipfont:
         Try
             answer = CDec(Amt * (((1 + tinterest) ^ period - 1) / tinterest))
         Catch ex As Exception
+            If tinterest = 0 Then answer = Amt * period
         End Try
         Return answer
     End Function
