@@ -313,7 +313,7 @@ Public Class calcdataDataSet
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddcalcRow(ByVal Period As Integer, ByVal NetGrowth As Integer, ByVal Total As Integer) As calcRow
+        Public Overloads Function AddcalcRow(ByVal Period As Decimal, ByVal NetGrowth As Decimal, ByVal Total As Decimal) As calcRow
             Dim rowcalcRow As calcRow = CType(Me.NewRow,calcRow)
             rowcalcRow.ItemArray = New Object() {Nothing, Period, NetGrowth, Total}
             Me.Rows.Add(rowcalcRow)
