@@ -31,7 +31,7 @@ Partial Class FrmCalc
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.rbFutureValue = New System.Windows.Forms.RadioButton
         Me.rbPresentValue = New System.Windows.Forms.RadioButton
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.BtnCalculate = New System.Windows.Forms.Button
         Me.txtCompounding = New System.Windows.Forms.TextBox
         Me.lblcompound = New System.Windows.Forms.Label
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider
@@ -168,14 +168,14 @@ Partial Class FrmCalc
         Me.rbPresentValue.Text = "Present Value"
         Me.rbPresentValue.UseVisualStyleBackColor = True
         '
-        'Button1
+        'BtnCalculate
         '
-        Me.Button1.Location = New System.Drawing.Point(260, 374)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(126, 35)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "Calculate"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BtnCalculate.Location = New System.Drawing.Point(260, 374)
+        Me.BtnCalculate.Name = "BtnCalculate"
+        Me.BtnCalculate.Size = New System.Drawing.Size(126, 35)
+        Me.BtnCalculate.TabIndex = 4
+        Me.BtnCalculate.Text = "Calculate"
+        Me.BtnCalculate.UseVisualStyleBackColor = True
         '
         'txtCompounding
         '
@@ -326,7 +326,7 @@ Partial Class FrmCalc
         Me.Controls.Add(Me.lblPosition)
         Me.Controls.Add(Me.lblcompound)
         Me.Controls.Add(Me.txtCompounding)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.BtnCalculate)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.lblanswer)
         Me.Controls.Add(Me.ToolStrip1)
@@ -363,7 +363,7 @@ Partial Class FrmCalc
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents rbFutureValue As System.Windows.Forms.RadioButton
     Friend WithEvents rbPresentValue As System.Windows.Forms.RadioButton
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents BtnCalculate As System.Windows.Forms.Button
     Friend WithEvents txtCompounding As System.Windows.Forms.TextBox
     Friend WithEvents lblcompound As System.Windows.Forms.Label
     Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider

@@ -61,7 +61,7 @@ Public Class FrmCalc
         InitPos.interest = txtInterest.Location
         InitPos.compounding = txtCompounding.Location
     End Sub
-    Public Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Public Sub BtnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCalculate.Click
         If Savings Then
             ' CalculateResults must run before CalculateTimeData. Its PutAnswer fills
             ' Result.Answer, which the fractional-period table row reads.
@@ -283,7 +283,7 @@ Public Class FrmCalc
             
             ' TimeView is already True here, so this recalculation fills the table as soon as it
             ' is shown.
-            Button1_Click_1(sender, e)
+            BtnCalculate_Click(sender, e)
             frmTimeView.scrollDataGrid()
         End If
     End Sub

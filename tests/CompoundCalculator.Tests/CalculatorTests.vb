@@ -7,10 +7,10 @@ Public Class CalculatorTests
     Public Sub CompoundSavingsGivesFutureAndPresentValue()
         Run(Sub()
                 Dim form As FrmCalc = Calc("1000", "6", "12", "2")
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal(Money(1127.16D), form.txtAnswer.Text)
                 form.rbPresentValue.Checked = True
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal(Money(887.19D), form.txtAnswer.Text)
             End Sub)
     End Sub
@@ -25,10 +25,10 @@ Public Class CalculatorTests
                 Assert.Equal("OFF Compounding OFF! ", form.Text)
                 Assert.Equal(Color.Coral, form.BackColor)
                 Assert.Equal("Future Amount", form.rbFutureValue.Text)
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal(Money(1120D), form.txtAnswer.Text)
                 form.rbPresentValue.Checked = True
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal(Money(880D), form.txtAnswer.Text)
 
                 form.BtnCompounding.PerformClick()
@@ -46,10 +46,10 @@ Public Class CalculatorTests
                 Assert.False(form.txtCompounding.Visible)
                 Assert.True(form.btnBeginning.Visible)
                 form.rbPresentValue.Checked = True
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal(Money(285.94D), form.txtAnswer.Text)
                 form.btnEnd.PerformClick()
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal(Money(272.32D), form.txtAnswer.Text)
             End Sub)
     End Sub
@@ -58,7 +58,7 @@ Public Class CalculatorTests
     Public Sub InputChecksClearWhatIsWrong()
         Run(Sub()
                 Dim form As FrmCalc = Calc("abc", "6", "abc", "2")
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal({"The value for Amount was not a proper number", "The value for Compounding was not a proper number"}, Messages)
                 Assert.Equal("", form.txtAmount.Text)
                 Assert.Equal("1", form.txtCompounding.Text)
@@ -68,7 +68,7 @@ Public Class CalculatorTests
                 form.txtAmount.Text = "1000"
                 form.txtInterest.Text = "-6"
                 form.txtCompounding.Text = "0.5"
-                form.Button1_Click_1(form.Button1, EventArgs.Empty)
+                form.BtnCalculate_Click(form.BtnCalculate, EventArgs.Empty)
                 Assert.Equal({" Negative Values are not Permitted"}, Messages)
                 Assert.Equal("", form.txtInterest.Text)
                 Assert.Equal("1000", form.txtAmount.Text)
