@@ -7,7 +7,7 @@ Public Class frmTimeView
         CalcdataDataSet.Tables("calc").Rows.Clear()
 
     End Sub
-    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTimeView_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' If Fill fails the table starts empty and rows are kept in memory only.
             Me.CalcTableAdapter.Fill(Me.CalcdataDataSet.calc)
