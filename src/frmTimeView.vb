@@ -1,5 +1,4 @@
 Public Class frmTimeView
-    Dim colorcount
     Private Sub frmTimeView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
 
         ' Rows.Clear removes rows without marking them deleted, so later adapter updates send no
@@ -22,18 +21,14 @@ Public Class frmTimeView
     End Sub
     Public Sub addrow(ByVal period As Decimal, ByVal netgrowth As Decimal, ByVal total As Decimal)
         Dim cel As New DataGridViewTextBoxCell
-        Dim gcel As New DataGridViewTextBoxCell
-        gcel = vTimeView.Columns(1).CellTemplate
+        Dim gcel As DataGridViewCell = vTimeView.Columns(1).CellTemplate
         Dim cell As DataGridViewColumn = vTimeView.Columns(1)
         Dim cell2 As DataGridViewColumn = vTimeView.Columns(2)
         Dim cell3 As DataGridViewColumn = vTimeView.Columns(3)
-        Dim t As New DataTable
-        Dim c As New DataColumn
 
         ' A zero period gets red cells: the column templates are swapped before the row is added
         ' and restored after, so only rows created in between take the red style.
         If period = 0 Then
-            gcel = cell.CellTemplate
             cel.Style.BackColor = Color.IndianRed
             cell.CellTemplate = cel
             cell2.CellTemplate = cel
