@@ -140,11 +140,7 @@ Public Class FrmCalc
         PutAnswer(answer)
     End Sub
     Private Sub sTimeView(ByVal Amt As Decimal, ByVal Interest As Decimal, ByVal Period As Decimal)
-        Dim i As Integer
         frmTimeView.CalcBindingSource.MoveFirst()
-        For i = 1 To CInt(Period)
-            Dim PeriodAmount As Decimal = Amt * (1 + CDec(Interest / 100))
-        Next
         frmTimeView.CalcBindingSource.MoveLast()
     End Sub
     Private Sub PutAnswer(ByVal Answer As Decimal)
@@ -215,7 +211,6 @@ Public Class FrmCalc
         Return 0
     End Function
     Public Sub BtnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHelp.Click
-        Dim Proc As New System.Diagnostics.Process
         Try
             ' A relative path resolves against the current working directory. Any failure to start
             ' the help file shows helpmissing instead.
