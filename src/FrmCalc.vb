@@ -590,7 +590,7 @@ skipfont:
         PutAnswer(answer)
     End Sub
     Public Sub AnuityTimeData()
-        Dim amount, answer, interest, period, compounding, temp_answer, tinterest As Decimal
+        Dim amount, answer, interest, period, compounding, tinterest As Decimal
         Dim i As Integer
         Dim last_period As Decimal
         amount = GetAmount()
