@@ -114,10 +114,10 @@ Public Class FrmCalc
                 ' Compound future value, amount * (1 + r/(100*m))^(n*m). For example, 1000 at 6%
                 ' with m = 12 over 2 periods gives 1000 * 1.005^24 ≈ 1127.16. The power is
                 ' computed in Double and converted back with CDec.
-                answer = CDec(amount * CDbl(1 + interest / (100 * compounding)) ^ CDbl((period * compounding)))
+                answer = CDec(amount * (1 + interest / (100 * compounding)) ^ (period * compounding))
             Else
                 ' Same factor as a divisor. In the example above, 1000 / 1.12716 ≈ 887.19.
-                answer = CDec(amount / CDbl(1 + interest / (100 * compounding)) ^ CDbl((period * compounding)))
+                answer = CDec(amount / (1 + interest / (100 * compounding)) ^ (period * compounding))
             End If
             
         End If
