@@ -157,7 +157,7 @@ Public Class FrmCalc
         If txtAmount.Text <> "" Then
             Try
                 Result.Amount = CDec(txtAmount.Text)
-                Return CDec(txtAmount.Text)
+                Return Result.Amount
             Catch ex As Exception
                 MsgBox("The value for Amount was not a proper number")
                 txtAmount.Text = ""
@@ -177,7 +177,7 @@ Public Class FrmCalc
                     txtCompounding.Text = "1"
                     Return 1
                 End If
-                Return CDec(txtCompounding.Text)
+                Return Result.Compounding
             Catch ex As Exception
                 MsgBox("The value for Compounding was not a proper number")
                 txtCompounding.Text = "1"
@@ -190,7 +190,7 @@ Public Class FrmCalc
         If txtInterest.Text <> "" Then
             Try
                 Result.Interest = CDec(txtInterest.Text)
-                Return CDec(txtInterest.Text)
+                Return Result.Interest
             Catch ex As Exception
                 MsgBox("The value for Interest was not a proper number")
                 txtInterest.Text = ""
@@ -202,7 +202,7 @@ Public Class FrmCalc
         If txtPeriod.Text <> "" Then
             Try
                 Result.Period = CDec(txtPeriod.Text)
-                Return CDec(txtPeriod.Text)
+                Return Result.Period
             Catch ex As Exception
                 MsgBox("The value for Period was not a proper number")
                 txtPeriod.Text = ""
