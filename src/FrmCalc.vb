@@ -700,8 +700,8 @@ skipfont:
         End Try
         Return answer
     End Function
-    Private Sub BeginEndRadio(ByVal [Turn_On] As Boolean)
-        If [Turn_On] Then
+    Private Sub BeginEndRadio(ByVal Turn_On As Boolean)
+        If Turn_On Then
             btnBeginning.Visible = True
             btnEnd.Visible = True
             AnuityRadioGroup.Visible = True
