@@ -139,7 +139,7 @@ Public Class FrmCalc
         End If
         PutAnswer(answer)
     End Sub
-    Private Sub sTimeView(ByVal Amt As Decimal, ByVal Interest As Decimal, ByVal Period As Decimal)
+    Private Sub sTimeView()
         frmTimeView.CalcBindingSource.MoveFirst()
         frmTimeView.CalcBindingSource.MoveLast()
     End Sub
@@ -363,7 +363,7 @@ Public Class FrmCalc
             End If
         End If
         If TimeView Then
-            sTimeView(amount, interest, period)
+            sTimeView()
             frmTimeView.Refresh()
         End If
     End Sub
@@ -666,7 +666,7 @@ skipfont:
             End If
         End If
         If TimeView Then
-            sTimeView(amount, interest, period)
+            sTimeView()
             frmTimeView.Refresh()
         End If
     End Sub
